@@ -7,7 +7,7 @@ Public Class Main
 
 
     ' URL link to texts with newversion number
-    Private ReadOnly newversiontxtURL As String = "http://www.devsite.example/files/dAPODv_latest_version.txt"
+    Private ReadOnly newversiontxtURL As String = My.Settings.NewVersionTxtURL
 
     ' URL link to my specific website
     Private ReadOnly devwebsiteURL As String = "http://www.devsite.example"
@@ -32,7 +32,7 @@ Public Class Main
         Text = Text & "  (" & TodayInEnglish & ")"
 
         ' once the date is confirmed as today we can build the todaylink string
-        TxtBxURL.Text = "https://apod.nasa.gov/apod/ap" & regDate.ToString("yyMMdd") & ".html"
+        TxtBxURL.Text = My.Settings.ApodURL & "ap" & regDate.ToString("yyMMdd") & ".html"
 
         ToolTipCredit.SetToolTip(Me.RichTxtBxAltInfo, "Image Credit & Copyright")
         ToolTipExplanation.SetToolTip(Me.RichTxtBxExplanation, "Explanation")

@@ -35,8 +35,8 @@ Module md_photo
 
         ' The link is relative to the apod/ folder. LoadAsync returns before the image arrives, so
         ' saving is left for a later step.
-        Main.PictureBox1.LoadAsync("https://apod.nasa.gov/apod/" & photo)
-        Main.ExtractedLink.Text = "https://apod.nasa.gov/apod/" & photo
+        Main.PictureBox1.LoadAsync(My.Settings.ApodURL & photo)
+        Main.ExtractedLink.Text = My.Settings.ApodURL & photo
 
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         ' LOGIC PHOTO
@@ -49,7 +49,7 @@ Module md_photo
 
         ' Needs the image loaded and the APODs folder present. regDate is fixed when the module
         ' first starts, not at save time.
-        Main.PictureBox1.Image.Save(IO.Path.Combine(My.Application.Info.DirectoryPath, "APODs\APOD_" & regDate.ToString("yyyy-MM-dd") & ".jpg"))
+        Main.PictureBox1.Image.Save(IO.Path.Combine(My.Application.Info.DirectoryPath, "APODs", "APOD_" & regDate.ToString("yyyy-MM-dd") & ".jpg"))
         Main.ListBox1.Items.Add("Photo save OK")
         Main.ListBox1.TopIndex = (Main.ListBox1.Items.Count - 1)
 

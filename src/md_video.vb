@@ -121,7 +121,7 @@ Module md_video
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''' 
 
 
-        Main.PictureBox1.LoadAsync("https://img.youtube.com/vi/" & video & "/maxresdefault.jpg")
+        Main.PictureBox1.LoadAsync(My.Settings.ThumbnailURL & video & "/maxresdefault.jpg")
 
 
         ' The queue is reset and scaling runs right after LoadAsync starts, without waiting for
@@ -132,7 +132,7 @@ Module md_video
     Public Sub DownloadAPODThumb()
         ' Saves whatever PictureBox1 shows, under the vt_ prefix and the date fixed when the
         ' module started.
-        Main.PictureBox1.Image.Save(IO.Path.Combine(My.Application.Info.DirectoryPath, "APODs\APOD_vt_" & regDate.ToString("yyyy-MM-dd") & ".jpg"))
+        Main.PictureBox1.Image.Save(IO.Path.Combine(My.Application.Info.DirectoryPath, "APODs", "APOD_vt_" & regDate.ToString("yyyy-MM-dd") & ".jpg"))
         Main.ListBox1.Items.Add("Video thumbnail save OK")
         Main.ListBox1.TopIndex = (Main.ListBox1.Items.Count - 1)
 
