@@ -225,8 +225,12 @@ Public Class Main
 
 
         ' LblPorV is set by PhotoOrVideo. Saving starts only after PictureBox1 has finished
-        ' loading.
-        If LblPorV.Text = "photo" Then
+        ' loading, and only when the image arrived.
+        If e.Error IsNot Nothing OrElse e.Cancelled Then
+            ListBox1.Items.Add("Image load failed")
+            ListBox1.TopIndex = ListBox1.Items.Count - 1
+
+        ElseIf LblPorV.Text = "photo" Then
             md_photo.DownloadAPOD()
 
 
@@ -312,14 +316,14 @@ Public Class Main
 
 
         Try
-            Dim client As New Net.WebClient
-            Dim DownloadVersion As String = client.DownloadString(newversiontxtURL)
+            Using client As New Net.WebClient
+                Dim DownloadVersion As String = client.DownloadString(newversiontxtURL)
 
-            ' CInt throws unless the downloaded text is a whole number. latestversion then stays
-            ' Nothing and the update link stays hidden.
-            BackgroundWorker1.ReportProgress(CInt(DownloadVersion))
-            latestversion = DownloadVersion
-
+                ' CInt throws unless the downloaded text is a whole number. latestversion then stays
+                ' Nothing and the update link stays hidden.
+                BackgroundWorker1.ReportProgress(CInt(DownloadVersion))
+                latestversion = DownloadVersion
+            End Using
 
         Catch ex As Exception
 
@@ -333,8 +337,8 @@ Public Class Main
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
         If latestversion IsNot Nothing Then
-            If latestversion.ToString > Application.ProductVersion() Then
-                If latestversion.ToString > Application.ProductVersion.ToString Then
+            If CInt(latestversion) > My.Application.Info.Version.Major Then
+                If CInt(latestversion) > My.Application.Info.Version.Major Then
 
                     LinkLabel1.Visible = True
 

@@ -18,7 +18,7 @@ Module md_photo
         Dim mStop As Int32 = soup.IndexOf(".jpg")
 
         ' With no match the link stays empty, and the request below goes to the bare folder URL.
-        If (mStart >= 0) AndAlso (mStop > mStart) Then
+        If soup.Contains("href") AndAlso (mStop > mStart) Then
             photo = soup.Substring(mStart, mStop - mStart + 4)
         End If
 
@@ -87,6 +87,8 @@ Module md_photo
             ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
 
         Catch ex As Exception
+            Main.ListBox1.Items.Add("Texts save failed")
+            Main.ListBox1.TopIndex = (Main.ListBox1.Items.Count - 1)
         End Try
 
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''

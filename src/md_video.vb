@@ -13,8 +13,8 @@ Module md_video
         Dim mStart As Int32 = soup.IndexOf("src=") + 5
         Dim mStop As Int32 = soup.IndexOf("?")
 
-        ' A ? that comes before src= leaves the link empty.
-        If (mStart >= 0) AndAlso (mStop > mStart) Then
+        ' A ? that comes before src=, or no src= at all, leaves the link empty.
+        If soup.Contains("src=") AndAlso (mStop > mStart) Then
             video = soup.Substring(mStart, mStop - mStart + 0)
         End If
 
@@ -88,6 +88,8 @@ Module md_video
 
             End If
         Catch ex As Exception
+            Main.ListBox1.Items.Add("Texts save failed")
+            Main.ListBox1.TopIndex = (Main.ListBox1.Items.Count - 1)
         End Try
 
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -113,7 +115,7 @@ Module md_video
         Dim mStart As Int32 = soup.IndexOf("embed/") + 6
         Dim mStop As Int32 = soup.IndexOf("?")
 
-        If (mStart >= 0) AndAlso (mStop > mStart) Then
+        If soup.Contains("embed/") AndAlso (mStop > mStart) Then
             video = soup.Substring(mStart, mStop - mStart + 0)
         End If
 

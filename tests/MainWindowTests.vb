@@ -73,6 +73,17 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Sub PhotoThatFailsToLoadIsNotSaved()
+        Form.LblPorV.Text = "photo"
+        Form.TextBox2.Text = "<a href=""image/2612/Missing.jpg"">"
+        md_photo.GetPhoto()
+        Assert.True(WaitFor(Function() Log().Contains("Image load failed") AndAlso Form.LblQueue.Text = "0"))
+
+        Assert.DoesNotContain("Photo save OK", Log())
+        Assert.False(IO.File.Exists(IO.Path.Combine(APODs, "APOD_" & Today & ".jpg")))
+    End Sub
+
+    <Fact>
     Sub PhotoTextsOfTheDayAreWrittenOnce()
         Dim texts = IO.Path.Combine(APODs, "APOD_" & Today & ".txt")
         IO.File.WriteAllText(texts, "earlier run")
