@@ -63,16 +63,16 @@ Public Class Main
 
 
         Try
-            Dim tegURL As String = TxtBxURL.Text
-            Dim tegWeb As New HtmlAgilityPack.HtmlWeb
-            Dim tegDocNode As HtmlAgilityPack.HtmlNode
+            Dim pageURL As String = TxtBxURL.Text
+            Dim htmlWeb As New HtmlAgilityPack.HtmlWeb
+            Dim pageNode As HtmlAgilityPack.HtmlNode
             ' somehow 'body' has two 'center's
-            tegDocNode = tegWeb.Load(tegURL).DocumentNode.SelectSingleNode("/html/body/center[1]/p[2]")
+            pageNode = htmlWeb.Load(pageURL).DocumentNode.SelectSingleNode("/html/body/center[1]/p[2]")
 
 
             ' If the page layout changes, SelectSingleNode returns Nothing and this line throws.
             ' The catch then shows the message and the queue never reaches "2".
-            TextBox2.Text = tegDocNode.InnerHtml.ToString
+            TextBox2.Text = pageNode.InnerHtml.ToString
 
 
             If TextBox2.Text Is "" Then
@@ -262,18 +262,18 @@ Public Class Main
 
         Try
 
-            Dim tegURL As String = TxtBxURL.Text
-            Dim tegWeb As New HtmlAgilityPack.HtmlWeb
-            Dim tegDoc As HtmlAgilityPack.HtmlDocument = tegWeb.Load(tegURL)
-            Dim tegDocNode As HtmlAgilityPack.HtmlNode
+            Dim pageURL As String = TxtBxURL.Text
+            Dim htmlWeb As New HtmlAgilityPack.HtmlWeb
+            Dim pageDoc As HtmlAgilityPack.HtmlDocument = htmlWeb.Load(pageURL)
+            Dim pageNode As HtmlAgilityPack.HtmlNode
 
             'This section is responsible for the Alt info
-            tegDocNode = tegDoc.DocumentNode.SelectSingleNode("/html/body/center[2]")
-            RichTxtBxAltInfo.Text = tegDocNode.InnerText
+            pageNode = pageDoc.DocumentNode.SelectSingleNode("/html/body/center[2]")
+            RichTxtBxAltInfo.Text = pageNode.InnerText
 
             'This section is responsible for the Explanation
-            tegDocNode = tegDoc.DocumentNode.SelectSingleNode("/html/body/p[1]")
-            RichTxtBxExplanation.Text = tegDocNode.InnerText
+            pageNode = pageDoc.DocumentNode.SelectSingleNode("/html/body/p[1]")
+            RichTxtBxExplanation.Text = pageNode.InnerText
 
 
         Catch ex As Exception
