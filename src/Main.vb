@@ -23,7 +23,6 @@ Public Class Main
         Me.ForeColor = Color.WhiteSmoke
 
         ' CURRENT YEAR MONTH and DAY IN ENGLISH
-        Dim TodayOnlyMonth As String = DateTime.Now.ToString("MMMM", System.Globalization.CultureInfo.CreateSpecificCulture("en-GB"))
         ' en-GB gives English month names on any system locale, e.g. 15 Dec 2020 gives "2020
         ' December 15".
         TodayInEnglish = (regDate.ToString("yyyy MMMM dd", New System.Globalization.CultureInfo("en-GB")))
@@ -72,7 +71,7 @@ Public Class Main
 
             ' If the page layout changes, SelectSingleNode returns Nothing and this line throws.
             ' The catch then shows the message and the queue never reaches "2".
-            TextBox2.Text = pageNode.InnerHtml.ToString
+            TextBox2.Text = pageNode.InnerHtml
 
 
             If TextBox2.Text Is "" Then

@@ -59,8 +59,7 @@ Module md_photo
         Try
 
             Dim directory As String = My.Application.Info.DirectoryPath & "\APODs"
-            Dim targetFilename As String = "apodtext.txt"
-            targetFilename = targetFilename.Replace("apodtext.txt", "APOD_" & DateTime.Now.ToString("yyyy-MM-dd") & ".txt")
+            Dim targetFilename As String = "APOD_" & DateTime.Now.ToString("yyyy-MM-dd") & ".txt"
             Dim fullPath As String = IO.Path.Combine(directory, targetFilename)
 
             ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''

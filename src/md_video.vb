@@ -15,7 +15,7 @@ Module md_video
 
         ' A ? that comes before src=, or no src= at all, leaves the link empty.
         If soup.Contains("src=") AndAlso (mStop > mStart) Then
-            video = soup.Substring(mStart, mStop - mStart + 0)
+            video = soup.Substring(mStart, mStop - mStart)
         End If
 
         Main.ExtractedLink.Text = video
@@ -63,9 +63,8 @@ Module md_video
     Public Sub SaveTextVideo()
         Try
             Dim directory As String = My.Application.Info.DirectoryPath & "\APODs"
-            Dim targetFilename As String = "apodtext.txt"
             ' The vt_ prefix keeps video texts apart from photo texts of the same day.
-            targetFilename = targetFilename.Replace("apodtext.txt", "APOD_vt_" & DateTime.Now.ToString("yyyy-MM-dd") & ".txt")
+            Dim targetFilename As String = "APOD_vt_" & DateTime.Now.ToString("yyyy-MM-dd") & ".txt"
             Dim fullPath As String = IO.Path.Combine(directory, targetFilename)
 
             ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -116,7 +115,7 @@ Module md_video
         Dim mStop As Int32 = soup.IndexOf("?")
 
         If soup.Contains("embed/") AndAlso (mStop > mStart) Then
-            video = soup.Substring(mStart, mStop - mStart + 0)
+            video = soup.Substring(mStart, mStop - mStart)
         End If
 
         Main.TxtBxThumbnail.Text = video
