@@ -337,11 +337,9 @@ Public Class Main
 
         If latestversion IsNot Nothing Then
             If CInt(latestversion) > My.Application.Info.Version.Major Then
-                If CInt(latestversion) > My.Application.Info.Version.Major Then
 
-                    LinkLabel1.Visible = True
+                LinkLabel1.Visible = True
 
-                End If
             End If
         End If
 
